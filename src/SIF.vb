@@ -278,7 +278,7 @@ Public Class SIF
             ' With the "#.#####" format, a duration under one second has no leading zero: 5 images
             ' at 10 FPS gives ".5".
             fs += vbCrLf & "   animate: " & S.ToString("#.#####") & ", Loopforward, linear, opacity,  -" & nIm.ToString("0.0")
-            fs += vbCrLf & "	}  // end of Sprite " & nIm.ToString("D" & dig)
+            fs += vbCrLf & "	}  // end of Sprite " & FStwo.ToString("D" & dig)
         Next
         ' This closes the quad that holds every sprite above. The clip sprites that follow are
         ' outside it but still inside the camera.
@@ -299,7 +299,7 @@ Public Class SIF
         fs += vbCrLf & "source: Clip"
         fs += vbCrLf & "color: " & ClipNameCOR.ToString("0.00") & ", " & ClipNameCOG.ToString("0.00") & ", " & ClipNameCOB.ToString("0.00")
         fs += vbCrLf & "	}  // End of clipNamesprite"
-        fs += vbCrLf & "Close the Camera"
+        fs += vbCrLf & "// Close the Camera"
         fs += vbCrLf & "    } // Close the Scene Camera"
         fs += vbCrLf & "// if it's not in the Camera strange things happen"
 

@@ -66,6 +66,7 @@ Public Class SIFTests
             Assert.Contains("source: Frame003" & vbLf & vbTab & "size: 1920,1080" & vbLf & vbTab & "pos: 0, 0, -100" & vbLf & vbTab & "rot: 12.50, 0.00, 0.00", scene)
             Assert.Contains("pos: 9, 440, 0", scene)
             Assert.Contains("pos: 11, 335, 0", scene)
+            Assert.Contains("End of clipNamesprite" & vbLf & "// Close the Camera" & vbLf & "    } // Close the Scene Camera", scene)
 
             Dim first = f.rtb_Scene.Text
             f.btn_Create.PerformClick()
