@@ -197,12 +197,9 @@ Public Class SIF
         GetManualValues()      ' Get and create the  variables for the Clip, Quad and sprite etc.
 
 
-        Dim FStwo, j, m, n, g As Integer
-        Dim pa, ClipDIR As String
+        Dim FStwo As Integer
+        Dim pa As String
         Dim nIm As Int16
-        j = 0 ' counter for displaying puposes
-        m = 0 : n = 0 : g = 0
-        Dim ext As String
         Dim SFN As Int16
         Dim dig As String
         Dim S As Double
@@ -212,12 +209,9 @@ Public Class SIF
         SFN = tb_SFNumber.Text
         pa = tb_Path.Text
 
-        ClipDIR = ""
-        FStwo = 0
         nIm = tb_NImages.Text   ' # of images to use.
-        ext = "//SIF-scene-image-flip.scn"
         ' fs is reset on every click so a second Create does not append to the last scene.
-        fs = "" : fs = ext & vbCrLf & vbCrLf
+        fs = "//SIF-scene-image-flip.scn" & vbCrLf & vbCrLf
 
         fs += "/////////////////////////////////////" & vbCrLf
         fs += "// Image-Flip scene by PixelMaker" & vbCrLf
@@ -305,8 +299,6 @@ Public Class SIF
 
         ' btn_Copy reads the scene from this box, so the copied text is only what is shown here.
         rtb_Scene.Text = fs
-        Dim Data() As Byte
-        Data = System.Text.Encoding.Default.GetBytes(ClipDIR)
     End Sub
     ''' <summary>
     ''' Any conversion error while the user is still typing, such as an empty start number, is
