@@ -197,7 +197,7 @@ Public Class SIF
         GetManualValues()      ' Get and create the  variables for the Clip, Quad and sprite etc.
 
 
-        Dim FStwo As Integer
+        Dim Frame As Integer
         Dim pa As String
         Dim nIm As Int16
         Dim SFN As Int16
@@ -224,13 +224,13 @@ Public Class SIF
         ' Create a clips (with the same name) because of the image directory is not remembered from frame to frame.
         fs += "clip {" & vbCrLf & "id: Clip" & vbCrLf
         fs += "deny: table, top, accessories, cage, inout" & vbCrLf & "	}" & vbCrLf
-        For FStwo = 1 To nIm
+        For Frame = 1 To nIm
             ' Texture ids always count from 1, whatever the starting file number, so the sprite
             ' sources below can use the loop index directly.
-            fs += "Texture {" & vbCrLf & "	id: Frame" & FStwo.ToString("D" & dig) & vbCrLf  ' Create a texture for each image
+            fs += "Texture {" & vbCrLf & "	id: Frame" & Frame.ToString("D" & dig) & vbCrLf  ' Create a texture for each image
             ' The file number is shifted by the starting number. With SFN = 5 and dig = "4", the
             ' first texture reads capture0005.jpg while its id is still Frame0001.
-            fs += "	source: " & pa & "/" & tb_BaseName.Text & (FStwo + SFN - 1).ToString("D" & dig) & tb_ext.Text & vbCrLf
+            fs += "	source: " & pa & "/" & tb_BaseName.Text & (Frame + SFN - 1).ToString("D" & dig) & tb_ext.Text & vbCrLf
             fs += "	}" & vbCrLf
         Next
         ' The camera block stays open here. The quad, clip sprite and clip name sprite are all
@@ -260,19 +260,19 @@ Public Class SIF
         ' and loses nIm over S seconds, so the frames fade in turn. With 30 images at 10 FPS the
         ' line reads "animate: 3, Loopforward, linear, opacity,  -30.0". With nIm = 1 this loop
         ' writes nothing.
-        For FStwo = nIm - 1 To 1 Step -1
+        For Frame = nIm - 1 To 1 Step -1
             fs += vbCrLf & " sprite {" '  frame from last one
-            fs += vbCrLf & "	source: Frame" & FStwo.ToString("D" & dig)
+            fs += vbCrLf & "	source: Frame" & Frame.ToString("D" & dig)
 
             fs += vbCrLf & "	size: " & SpriteWX.ToString("0") & "," & SpriteHY.ToString("0") & ""  '  for every other image create spite objects
             fs += vbCrLf & "	pos: " & SpritePX.ToString("0") & ", " & SpritePY.ToString("0") & ", " & SpritePZ.ToString("0")
             fs += vbCrLf & "	rot: " & SpriteROTX.ToString("0.0") & ", " & SpriteROTY.ToString("0.0") & ", " & SpriteROTZ.ToString("0.0")
-            fs += vbCrLf & "	opacity: " & FStwo.ToString("0.00")
+            fs += vbCrLf & "	opacity: " & Frame.ToString("0.00")
             S = nIm / tb_FPS.Text
             ' With the "#.#####" format, a duration under one second has no leading zero: 5 images
             ' at 10 FPS gives ".5".
             fs += vbCrLf & "   animate: " & S.ToString("#.#####") & ", Loopforward, linear, opacity,  -" & nIm.ToString("0.0")
-            fs += vbCrLf & "	}  // end of Sprite " & FStwo.ToString("D" & dig)
+            fs += vbCrLf & "	}  // end of Sprite " & Frame.ToString("D" & dig)
         Next
         ' This closes the quad that holds every sprite above. The clip sprites that follow are
         ' outside it but still inside the camera.
